@@ -2,47 +2,46 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        ' EE is used because VB names ignore case, so E would clash with the parameter e.
-        Dim A, B, C, D, EE, F, G As Single
-        Dim A1, B1, C1, D1, E1, F1, G1 As Single
-        Dim u, v, w, x, y, z, k As Single
-        Dim p, q, r, s, t, o, n As Single
+        Dim courseCredit1, courseCredit2, courseCredit3, courseCredit4, courseCredit5, courseCredit6, courseCredit7 As Single
+        Dim creditEarned1, creditEarned2, creditEarned3, creditEarned4, creditEarned5, creditEarned6, creditEarned7 As Single
+        Dim points1, points2, points3, points4, points5, points6, points7 As Single
+        Dim totalPoints, totalCredits, sgpa As Single
 
         ' Odd-numbered boxes hold credits earned and even-numbered ones hold course credits. Empty
         ' or non-numeric text makes CType throw here.
-        A1 = CType(TextBox1.Text, Single)
-        B1 = CType(TextBox3.Text, Single)
-        C1 = CType(TextBox5.Text, Single)
-        D1 = CType(TextBox7.Text, Single)
-        E1 = CType(TextBox9.Text, Single)
-        F1 = CType(TextBox11.Text, Single)
-        G1 = CType(TextBox13.Text, Single)
+        creditEarned1 = CType(TextBox1.Text, Single)
+        creditEarned2 = CType(TextBox3.Text, Single)
+        creditEarned3 = CType(TextBox5.Text, Single)
+        creditEarned4 = CType(TextBox7.Text, Single)
+        creditEarned5 = CType(TextBox9.Text, Single)
+        creditEarned6 = CType(TextBox11.Text, Single)
+        creditEarned7 = CType(TextBox13.Text, Single)
 
-        A = CType(TextBox2.Text, Single)
-        B = CType(TextBox4.Text, Single)
-        C = CType(TextBox6.Text, Single)
-        D = CType(TextBox8.Text, Single)
-        EE = CType(TextBox10.Text, Single)
-        F = CType(TextBox12.Text, Single)
-        G = CType(TextBox14.Text, Single)
+        courseCredit1 = CType(TextBox2.Text, Single)
+        courseCredit2 = CType(TextBox4.Text, Single)
+        courseCredit3 = CType(TextBox6.Text, Single)
+        courseCredit4 = CType(TextBox8.Text, Single)
+        courseCredit5 = CType(TextBox10.Text, Single)
+        courseCredit6 = CType(TextBox12.Text, Single)
+        courseCredit7 = CType(TextBox14.Text, Single)
 
-        u = A1 * A
-        v = B1 * B
-        w = C1 * C
-        x = D1 * D
-        y = E1 * EE
-        z = F1 * F
-        k = G1 * G
+        points1 = creditEarned1 * courseCredit1
+        points2 = creditEarned2 * courseCredit2
+        points3 = creditEarned3 * courseCredit3
+        points4 = creditEarned4 * courseCredit4
+        points5 = creditEarned5 * courseCredit5
+        points6 = creditEarned6 * courseCredit6
+        points7 = creditEarned7 * courseCredit7
 
-        p = u + v + w + x + y + z + k
-        q = A + B + C + D + EE + F + G
+        totalPoints = points1 + points2 + points3 + points4 + points5 + points6 + points7
+        totalCredits = courseCredit1 + courseCredit2 + courseCredit3 + courseCredit4 + courseCredit5 + courseCredit6 + courseCredit7
 
-        ' With every course credit at zero, q is 0 and Single division yields NaN instead of
-        ' throwing. Example: 8 earned on 4 credits and 6 earned on 3 gives p = 50, q = 7, r ≈
-        ' 7.14.
-        r = p / q
+        ' With every course credit at zero, totalCredits is 0 and Single division yields NaN
+        ' instead of throwing. Example: 8 earned on 4 credits and 6 earned on 3 gives totalPoints =
+        ' 50, totalCredits = 7, sgpa ≈ 7.14.
+        sgpa = totalPoints / totalCredits
 
-        TextBox15.Text = CType(r, String)
+        TextBox15.Text = CType(sgpa, String)
 
         MsgBox("Software Developed By Er. Sample Developer           (+00-0000000000/dev@calc.example)")
 
