@@ -49,21 +49,21 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        TextBox1.Text = "0"
-        TextBox2.Text = "0"
-        TextBox3.Text = "0"
-        TextBox4.Text = "0"
-        TextBox5.Text = "0"
-        TextBox6.Text = "0"
-        TextBox7.Text = "0"
-        TextBox8.Text = "0"
-        TextBox9.Text = "0"
-        TextBox10.Text = "0"
-        TextBox11.Text = "0"
-        TextBox12.Text = "0"
-        TextBox13.Text = "0"
-        TextBox14.Text = "0"
-        TextBox15.Text = "0"
+        TextBox1.Text = CType(0, Int32)
+        TextBox2.Text = CType(0, Int32)
+        TextBox3.Text = CType(0, Int32)
+        TextBox4.Text = CType(0, Int32)
+        TextBox5.Text = CType(0, Int32)
+        TextBox6.Text = CType(0, Int32)
+        TextBox7.Text = CType(0, Int32)
+        TextBox8.Text = CType(0, Int32)
+        TextBox9.Text = CType(0, Int32)
+        TextBox10.Text = CType(0, Int32)
+        TextBox11.Text = CType(0, Int32)
+        TextBox12.Text = CType(0, Int32)
+        TextBox13.Text = CType(0, Int32)
+        TextBox14.Text = CType(0, Int32)
+        TextBox15.Text = CType(0, Int32)
 
     End Sub
 
@@ -71,21 +71,21 @@ Public Class Form1
 
         ' Load and Clear must zero the same fifteen boxes, since an empty box would make Calculate
         ' throw.
-        TextBox1.Text = "0"
-        TextBox2.Text = "0"
-        TextBox3.Text = "0"
-        TextBox4.Text = "0"
-        TextBox5.Text = "0"
-        TextBox6.Text = "0"
-        TextBox7.Text = "0"
-        TextBox8.Text = "0"
-        TextBox9.Text = "0"
-        TextBox10.Text = "0"
-        TextBox11.Text = "0"
-        TextBox12.Text = "0"
-        TextBox13.Text = "0"
-        TextBox14.Text = "0"
-        TextBox15.Text = "0"
+        TextBox1.Text = CType(0, Int32)
+        TextBox2.Text = CType(0, Int32)
+        TextBox3.Text = CType(0, Int32)
+        TextBox4.Text = CType(0, Int32)
+        TextBox5.Text = CType(0, Int32)
+        TextBox6.Text = CType(0, Int32)
+        TextBox7.Text = CType(0, Int32)
+        TextBox8.Text = CType(0, Int32)
+        TextBox9.Text = CType(0, Int32)
+        TextBox10.Text = CType(0, Int32)
+        TextBox11.Text = CType(0, Int32)
+        TextBox12.Text = CType(0, Int32)
+        TextBox13.Text = CType(0, Int32)
+        TextBox14.Text = CType(0, Int32)
+        TextBox15.Text = CType(0, Int32)
 
     End Sub
 End Class
